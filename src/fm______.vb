@@ -8,7 +8,6 @@ Public Class fm体重指数计算
     Private 结论差1 As String
 
     Public Sub New()
-        GUOGPJXigKcJ4mSQc7V(Me)
         InitializeComponent()
     End Sub
 
