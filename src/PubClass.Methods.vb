@@ -76,7 +76,7 @@ Partial Public Class PubClass
         If Double.TryParse(text.Trim, value) AndAlso value >= min AndAlso value <= max AndAlso Not (wholeOnly AndAlso value <> Math.Floor(value)) Then
             Return True
         End If
-        MessageBox.Show(name & "：请输入" & min & "～" & max & "之间的" & IIf(wholeOnly, "整数", "数值") & "！", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+        MessageBox.Show(name & "：" & min & "～" & max & "之间的" & IIf(wholeOnly, "整数", "数值") & "！", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
         Return False
     End Function
 

@@ -77,12 +77,13 @@ Public Class fm选择食物
         If s IsNot Nothing Then s = s.Replace("'", "''")
         GridCaption = FoodsAllTable.DefaultView
         If iscontain Then
-            GridCaption.RowFilter = "不区分大小写" & "(name like '%" & s & "%')" & (s.Length + 2)
+            ' A class's codes are its number followed by two digits.
+            GridCaption.RowFilter = "[序号] like '" & s & "*' and len([序号]) = " & (s.Length + 2)
         Else
             If isstartswith Then
-                GridCaption.RowFilter = "不区分大小写" & "(name like '" & s & "*')"
+                GridCaption.RowFilter = "[序号] like '" & s & "*'"
             Else
-                GridCaption.RowFilter = "不区分大小写" & "(name like '*" & s & "')"
+                GridCaption.RowFilter = "[名称] like '*" & s & "'"
             End If
         End If
     End Sub
@@ -115,11 +116,12 @@ Public Class fm选择食物
             Exit Sub
         End If
 
-        DataGrid食物列表.DataSource = GridCaption
-        ' The header row must contain the columns "序号" and "名称".
+        ' The header row must contain the columns "序号" and "名称". The style is mapped before the
+        ' grid is bound, since binding is when the grid takes up its columns.
         DataGrid食物列表.TableStyles(0).MappingName = GridCaption.Table.TableName
         DataGrid食物列表.TableStyles(0).GridColumnStyles(0).MappingName = "序号"
         DataGrid食物列表.TableStyles(0).GridColumnStyles(1).MappingName = "名称"
+        DataGrid食物列表.DataSource = GridCaption
         If GridCaption.Count = 0 Then
             MessageBox.Show("结果集内容为空", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
         End If
