@@ -80,9 +80,20 @@ Partial Public Class fmMain_Good
         Call f.ShowDialog()
     End Sub
 
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        Dim t As New fm胎儿成长表
+        Call t.ShowDialog()
+    End Sub
+
     Private Sub Menu帮助_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu帮助.Click
         Dim d As New fmHelp_Good
         Call d.ShowDialog()
+    End Sub
+
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+        Dim y As New fmToday
+        y.StartDate = AppClass.StartDate
+        Call y.ShowDialog()
     End Sub
 
     Private Sub Menu关于_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu关于.Click

@@ -113,12 +113,12 @@ Public Class fmUserRecord_Good
             Lbl_Else.Visible = True
             ReDim Info(RecordView.Count - 1)
             For i = 0 To RecordView.Count - 1
-                strText = RecordView.Item(i).Item("").ToString
+                strText = RecordView.Item(i).Item("日期").ToString
                 If strText.Length > 20 Then
                     strText = strText.Substring(0, 20) & ""
                 End If
                 Cbo_RecordList.Items.Add(strText)
-                Info(i) = CStr(RecordView.Item(i).Item(""))
+                Info(i) = CStr(RecordView.Item(i).Item("infoToBeAdd"))
             Next
             Btn_Add.Enabled = True
             Btn_Update.Enabled = True
@@ -147,7 +147,7 @@ Public Class fmUserRecord_Good
                 CurrentPointer = value
                 Try
                     Txt_Note.Text = RecordView.Item(value).Item("infoToBeAdd").ToString
-                    ShowDate = CDate(RecordView.Item(value).Item(""))
+                    ShowDate = CDate(RecordView.Item(value).Item("日期"))
                     MenuIndex.Text = CStr(value + 1) & "/" & CStr(RecordView.Count) '显示序号
                     ' Moving back to tab 0 raises TC_Set_SelectedIndexChanged. That handler
                     ' ignores tab 0, so the two do not loop.
@@ -228,15 +228,15 @@ Public Class fmUserRecord_Good
     Private Function FormatDate(ByVal dtValue As Date) As String
         Dim strDate As String
         Dim strPart As String
-        strDate = dtValue.Date.Year & ""
+        strDate = dtValue.Date.Year & "-"
         strPart = CStr(dtValue.Date.Month)
         If strPart.Length = 1 Then
-            strPart = "" & strPart
+            strPart = "0" & strPart
         End If
-        strDate = strDate & strPart & ""
+        strDate = strDate & strPart & "-"
         strPart = CStr(dtValue.Date.Day)
         If strPart.Length = 1 Then
-            strPart = "" & strPart
+            strPart = "0" & strPart
         End If
         strDate = strDate & strPart
         Return strDate
@@ -259,13 +259,13 @@ Public Class fmUserRecord_Good
         EditMode = True
         ' The combo index equals the view row index, because RefreshControls adds one item per row
         ' in view order.
-        CurrentIndex = CInt(RecordView.Item(Cbo_RecordList.SelectedIndex).Item(""))
+        CurrentIndex = CInt(RecordView.Item(Cbo_RecordList.SelectedIndex).Item("编号"))
         AddOrUpdateRecord()
     End Sub
 
     Private Sub Btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
         If MessageBox.Show("" & Btn_Save.Text & "", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.No Then Exit Sub
-        If Not (Txt_Note.Text.IndexOf("") = -1) Or Not (Txt_Note.Text.IndexOf("") = -1) Then
+        If Not (Txt_Note.Text.IndexOf("%") = -1) Or Not (Txt_Note.Text.IndexOf("/") = -1) Then
             MessageBox.Show("" & Btn_Save.Text & "", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Exit Sub
         End If
@@ -300,7 +300,7 @@ Public Class fmUserRecord_Good
 
     Private Sub Btn_Del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Del.Click
         If MessageBox.Show("", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.No Then Exit Sub
-        If exSQL("删除", CStr(RecordView.Item(Cbo_RecordList.SelectedIndex).Item("")), "", "", "") Then
+        If exSQL("删除", CStr(RecordView.Item(Cbo_RecordList.SelectedIndex).Item("编号")), "", "", "") Then
             RecordView = Nothing
             Call LoadRecords()
         End If
@@ -406,17 +406,17 @@ Public Class fmUserRecord_Good
             Next
         End If
         If exType = "添加" Then
-            If sqlValue(0) = "" Then
-                oDataSet.Tables(0).Rows(0).Item("infoToBeAdd") = 0 & "/" & Change2 & "/" & Change3 & "/" & Change4
+            If sqlValue.Length = 1 Then
+                oDataSet.Tables(0).Rows(0).Item("infoToBeAdd") = sqlValue(0) & "%" & 0 & "/" & Change2 & "/" & Change3 & "/" & Change4
             Else
                 ' The new id is one more than the first field of the last record. For example, a
                 ' last record starting "4/" gives id 5.
                 DbStr = sqlValue(sqlValue.Length - 1).Split("/"c)
                 oRow = oDataSet.Tables(0).Rows(0)
-                oRow.Item("infoToBeAdd") = oRow.Item("infoToBeAdd") & ("" & (Int(DbStr(0)) + 1 & "/" & Change2 & "/" & Change3 & "/" & Change4))
+                oRow.Item("infoToBeAdd") = oRow.Item("infoToBeAdd") & ("%" & (Int(DbStr(0)) + 1 & "/" & Change2 & "/" & Change3 & "/" & Change4))
             End If
         ElseIf exType = "" Then
-            oDataSet.Tables(0).Rows(0).Item("infoToBeAdd") = ""
+            oDataSet.Tables(0).Rows(0).Item("infoToBeAdd") = sqlValue(0)
         Else
             oDataSet.Tables(0).Rows(0).Item("infoToBeAdd") = ""
             ' Rebuilds the field from the non-blank slots, in their original order.
@@ -426,7 +426,7 @@ Public Class fmUserRecord_Good
                         oDataSet.Tables(0).Rows(0).Item("infoToBeAdd") = sqlValue(varZ)
                     Else
                         oRow = oDataSet.Tables(0).Rows(0)
-                        oRow.Item("infoToBeAdd") = oRow.Item("infoToBeAdd") & ("" & sqlValue(varZ))
+                        oRow.Item("infoToBeAdd") = oRow.Item("infoToBeAdd") & ("%" & sqlValue(varZ))
                     End If
                 End If
             Next
