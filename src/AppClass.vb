@@ -88,7 +88,7 @@ Public Class AppClass
     Public Shared Function get提示(ByVal week As Integer, ByVal Day As Integer) As String
         Dim msg As String
         If week >= 0 And week <= 4 Then
-            msg = "您已经度过" & CType(Day, String) & "周了,宝宝拥有了自己的大脑、眼睛、耳朵、嘴、胳膊、腿等所有器官。现在体长1.5mm,已具人的雏形。"
+            msg = "您已经度过" & CType(Day, String) & "天了,宝宝拥有了自己的大脑、眼睛、耳朵、嘴、胳膊、腿等所有器官。现在体长1.5mm,已具人的雏形。"
         ElseIf week >= 5 And week <= 8 Then
             msg = "您已经度过" & CType(Day, String) & "天了,宝宝此时的形状像一个蝌蚪,心脏也开始工作了。这时宝宝的体长会长到2.5cm,体重也会有450g。"
         ElseIf week >= 9 And week <= 12 Then
@@ -126,36 +126,36 @@ Public Class AppClass
         ' A Short starts at 0, so 0 is returned when no case matches.
         Dim xzvalue As Short
 
-        ' No year is given, so the date takes the current year. Whether the text reads as
-        ' month/day depends on the device's date format.
-        xingzuo = CDate(birthday.Month & "/" & birthday.Day)
+        ' The birthday is moved into 2000, the year of every case below (a leap year, so 29
+        ' February fits); the last case wraps the year end.
+        xingzuo = New Date(2000, birthday.Month, birthday.Day)
 
         ' Cases are checked in order and the first match wins.
         Select Case True
 
-            Case xingzuo >= Date.Parse("1996/01/20") And xingzuo <= Date.Parse("1996/02/18")
+            Case xingzuo >= Date.Parse("2000/01/20") And xingzuo <= Date.Parse("2000/02/18")
                 xzvalue = 1
             Case xingzuo >= Date.Parse("2000/02/19") And xingzuo <= Date.Parse("2000/03/20")
                 xzvalue = 2
-            Case xingzuo >= Date.Parse("1997/03/21") And xingzuo <= Date.Parse("1997/04/19")
+            Case xingzuo >= Date.Parse("2000/03/21") And xingzuo <= Date.Parse("2000/04/19")
                 xzvalue = 3
-            Case xingzuo >= Date.Parse("1978/04/20") And xingzuo <= Date.Parse("1978/05/20")
+            Case xingzuo >= Date.Parse("2000/04/20") And xingzuo <= Date.Parse("2000/05/20")
                 xzvalue = 4
-            Case xingzuo >= Date.Parse("1984/5/21") And xingzuo <= Date.Parse("1984/6/21")
+            Case xingzuo >= Date.Parse("2000/5/21") And xingzuo <= Date.Parse("2000/6/21")
                 xzvalue = 5
-            Case xingzuo >= Date.Parse("1988/06/22") And xingzuo <= Date.Parse("1988/07/22")
+            Case xingzuo >= Date.Parse("2000/06/22") And xingzuo <= Date.Parse("2000/07/22")
                 xzvalue = 6
-            Case xingzuo >= Date.Parse("1996/07/23") And xingzuo <= Date.Parse("1997/08/22")
+            Case xingzuo >= Date.Parse("2000/07/23") And xingzuo <= Date.Parse("2000/08/22")
                 xzvalue = 7
-            Case xingzuo >= Date.Parse("1998/08/23") And xingzuo <= Date.Parse("1998/09/22")
+            Case xingzuo >= Date.Parse("2000/08/23") And xingzuo <= Date.Parse("2000/09/22")
                 xzvalue = 8
-            Case xingzuo >= Date.Parse("1980/09/23") And xingzuo <= Date.Parse("1980/10/22")
+            Case xingzuo >= Date.Parse("2000/09/23") And xingzuo <= Date.Parse("2000/10/22")
                 xzvalue = 9
-            Case xingzuo >= Date.Parse("1980/10/23") And xingzuo <= Date.Parse("1980/11/21")
+            Case xingzuo >= Date.Parse("2000/10/23") And xingzuo <= Date.Parse("2000/11/21")
                 xzvalue = 10
-            Case xingzuo >= Date.Parse("1977/11/22") And xingzuo <= Date.Parse("1977/12/21")
+            Case xingzuo >= Date.Parse("2000/11/22") And xingzuo <= Date.Parse("2000/12/21")
                 xzvalue = 11
-            Case xingzuo >= Date.Parse("1990/12/22") And xingzuo <= Date.Parse("1991/01/19")
+            Case xingzuo >= Date.Parse("2000/12/22") Or xingzuo <= Date.Parse("2000/01/19")
                 xzvalue = 12
         End Select
         Return xzvalue

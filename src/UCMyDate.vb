@@ -197,11 +197,11 @@ Public Class UCMyDate
 
         Next X
 
-        ' Any exception here, such as a sibling control that is not a Panel, ends the search
-        ' silently after the grid is already filled.
+        ' Any exception here, such as a control with no Parent yet, ends the search silently after
+        ' the grid is already filled.
         Try
 
-            For Each X As Panel In Me.Parent.Controls
+            For Each X As Control In Me.Parent.Controls
 
                 If X.Name = "Panel3313" Then
 

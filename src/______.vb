@@ -71,7 +71,7 @@ Public Class fm孕期体重监测
         dv.RowFilter = "周数 = '" & Replace(Cbo_Week.Text, "'", "''") & "'"
         ' Zero or duplicate matching rows both give the no-data note.
         If dv.Count = 1 Then
-            dbDeltaWeight = dv.Item(0)("体重之差")
+            dbDeltaWeight = CurrentWeight - OldWeight
             dbCurrentDeltaWeight = dv.Item(0)("体重之差")
 
             Txt_Note.Text = "第" & Cbo_Week.Text & "周体重检查：" & vbCrLf

@@ -68,37 +68,44 @@ Partial Public Class fmMain_Good
     Private Sub Menu准备期_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu准备期.Click
         Dim p As New fm个人信息_Good
         Call p.ShowDialog()
+        p.Dispose()
     End Sub
 
     Private Sub Menu妊娠期_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu妊娠期.Click
         Dim s As New fm妊娠期
         Call s.ShowDialog()
+        s.Dispose()
     End Sub
 
     Private Sub Menu计算器_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu计算器.Click
         Dim f As New fm计算器
         Call f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         Dim t As New fm胎儿成长表
         Call t.ShowDialog()
+        t.Dispose()
     End Sub
 
     Private Sub Menu帮助_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu帮助.Click
         Dim d As New fmHelp_Good
         Call d.ShowDialog()
+        d.Dispose()
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Dim y As New fmToday
         y.StartDate = AppClass.StartDate
         Call y.ShowDialog()
+        y.Dispose()
     End Sub
 
     Private Sub Menu关于_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu关于.Click
         Dim a As New fmAbout_Good
         Call a.ShowDialog()
+        a.Dispose()
     End Sub
 
     Private Sub Menu退出_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu退出.Click

@@ -28,8 +28,8 @@ Public Class fmToday
             MessageBox.Show("开始日期不能晚于预产期。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Me.Close()
         Else
-            ' Appended only after the sign check, since the text then stops reading as a number.
-            Txt_NeedDays.Text += "，距离满产期还有 "
+            ' Worded only after the sign check, since the text then stops reading as a number.
+            Txt_NeedDays.Text = "距离满产期还有 " & Txt_NeedDays.Text & " 天"
             Txt_提示.Text = AppClass.get提示(AppClass.GetWeek(days), days)
         End If
     End Sub

@@ -84,7 +84,8 @@ Public Class fmUserRecord_Good
             Cbo_RecordList.Items.Add("")
             tabExtend(False, False, True, False, False)   '设置菜单状况
             MenuIndex.Text = ""
-            Btn_Add.Enabled = True
+            ' Add stays off while adding or editing, so the two modes never mix.
+            Btn_Add.Enabled = Not (Newmode Or EditMode)
             Btn_Update.Enabled = False
             Btn_Del.Enabled = False
             Btn_Delall.Enabled = False
@@ -376,10 +377,14 @@ Public Class fmUserRecord_Good
         Dim sqlValue() As String
         Dim oRow As DataRow
         oDataSet = New DataSet
-        oDataSet.ReadXml(PubClass.CurrentDirectory & "\DataBase.Xml")
-        ' This read is outside the Try, so a missing file, table or column throws to the caller
-        ' instead of showing the failure message.
-        sqlValue = oDataSet.Tables(0).Rows(0).Item("infoToBeAdd").ToString.Split("%"c)
+        ' A missing file, table or column shows the failure message, as a failed write does.
+        Try
+            oDataSet.ReadXml(PubClass.CurrentDirectory & "\DataBase.Xml")
+            sqlValue = oDataSet.Tables(0).Rows(0).Item("infoToBeAdd").ToString.Split("%"c)
+        Catch ex As Exception
+            MessageBox.Show(exType & "记录失败", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            Return False
+        End Try
         If exType = "修改" Then
             For varZ = 0 To sqlValue.Length - 1
                 DbStr = sqlValue(varZ).Split("/"c)

@@ -21,6 +21,7 @@ Partial Class fm他她迷
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
         Me.mainMenu1 = New System.Windows.Forms.MainMenu
         Me.MenuItem_Return = New System.Windows.Forms.MenuItem
         Me.Label2 = New System.Windows.Forms.Label
@@ -29,7 +30,7 @@ Partial Class fm他她迷
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
         Me.Cbo_month = New System.Windows.Forms.ComboBox
-        Me.Timer1 = New System.Windows.Forms.Timer
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Cbo_Age = New System.Windows.Forms.ComboBox
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.SuspendLayout()

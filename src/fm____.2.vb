@@ -37,16 +37,19 @@ Public Class fm运动耗能
         frm = New fmAddSport
         If frm.ShowDialog = DialogResult.OK Then
             ThisMemId = frm.myid
+            OpenReadData = True
         Else
+            frm.Dispose()
             bt_xuanze.Enabled = True
             bt_add.Enabled = False
             bt_jisuan.Enabled = False
-            ' After a cancelled pick, calc shows the totals so far without reading the inputs, and
-            ' add reopens the picker.
+            ' Until the next successful pick, calc shows the totals so far without reading the
+            ' inputs, and add reopens the picker.
             OpenReadData = False
             Exit Sub
         End If
         ThisMycaAct = frm.mycaAct
+        frm.Dispose()
         ' Entries start at index 8; field 0 is the id and field 3 the rate.
         For i = 8 To PubClass.myArraySports.Length - 1
             myarray = PubClass.myArraySports(i).Split("§"c)

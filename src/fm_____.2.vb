@@ -45,7 +45,8 @@ Public Class fm体脂率计算
         Else
             Me._颈围 = CDbl(Txt_neck.Text.Trim)
         End If
-        If PubClass.CheckInput("腹围", Txt_abdomen.Text, 30, 130, True) = False Then
+        ' A man's waist must be greater than his neck for the formula's Log10.
+        If PubClass.CheckInput("腹围", Txt_abdomen.Text, If(Rdo_Boy.Checked, Math.Max(30, Me._颈围 + 1), 30), 130, True) = False Then
             Return False
         Else
             Me._腹围 = CDbl(Txt_abdomen.Text.Trim)
@@ -53,7 +54,8 @@ Public Class fm体脂率计算
 
         '需要输入臀围
         If Me.Rdo_girl.Checked Then
-            If PubClass.CheckInput("臀围", Txt_臀围.Text, 30, 130, True) = False Then
+            ' Waist plus hip must be greater than the neck for the formula's Log10.
+            If PubClass.CheckInput("臀围", Txt_臀围.Text, Math.Max(30, Me._颈围 - Me._腹围 + 1), 130, True) = False Then
                 Return False
             Else
                 ' _臀围 is only refreshed for women, and the male formula never reads it.
@@ -79,9 +81,9 @@ Public Class fm体脂率计算
         _脂肪重 = 0
 
         If Rdo_Boy.Checked Then
-            ' Waist, neck and height are converted from cm to inches. Log10 needs waist greater
-            ' than neck, which the range checks alone don't guarantee. Example: waist 90, neck 38,
-            ' height 175 gives 20.81.
+            ' Waist, neck and height are converted from cm to inches. CheckInput has made the waist
+            ' greater than the neck, as Log10 needs. Example: waist 90, neck 38, height 175 gives
+            ' 20.81.
             _体脂 = CDbl(Format(85.20969 * Math.Log10(Me._腹围 / 2.54 - Me._颈围 / 2.54) - _
                 69.73016 * Math.Log10(_身高 / 2.54) + 37.26673, "0.00"))
 
@@ -101,8 +103,8 @@ Public Class fm体脂率计算
                 _结论 = "您的身体已经进入下降趋势"
             End If
         ElseIf Rdo_girl.Checked = True Then
-            ' Needs waist plus hip greater than neck for a positive Log10 argument. The result is
-            ' rounded to two decimals through Format.
+            ' CheckInput has made waist plus hip greater than neck, for a positive Log10 argument.
+            ' The result is rounded to two decimals through Format.
             _体脂 = CDbl(Format(161.27327 * Math.Log10(Me._腹围 / 2.54 + _臀围 / 2.54 - Me._颈围 / 2.54) - _
                 100.81032 * Math.Log10(_身高 / 2.54) - 69.55016, "0.00"))
 
@@ -161,7 +163,7 @@ Public Class fm体脂率计算
     Private Sub radiobutton6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Rdb_Lw.CheckedChanged
         If Me.Rdb_Lw.Checked Then
             Txt_result.Text = CStr(_去脂体重)
-            Label_体脂率.Text = "%"
+            Label_体脂率.Text = ""
         End If
     End Sub
 

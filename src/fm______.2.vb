@@ -33,6 +33,7 @@ Public Class fm食物营养计算
 
             ' A blank or non-numeric weight adds no row, so CDec below never sees bad text.
             If Not IsNumeric(frm.Txt_weight.Text) Or frm.Txt_weight.Text = "" Then
+                frm.Dispose()
                 Exit Sub
             End If
 
@@ -73,6 +74,7 @@ Public Class fm食物营养计算
             Txt_糖类.Text = "" & CStr(dbcTang) & ""
 
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub bt_del_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_del.Click

@@ -29,29 +29,28 @@ Public Class fm体重指数计算
                 bmi = CDbl(Format(CDbl(Me.TextBox体重.Text) / (CDbl(Me.TextBox身高.Text) / 100) / (CDbl(Me.TextBox身高.Text) / 100), "#0.0"))
                 结论正常体重 = Format(18.5 * (CDbl(Me.TextBox身高.Text) / 100) * (CDbl(Me.TextBox身高.Text) / 100), "#0.0") & "～" & Format(24.9 * (CDbl(Me.TextBox身高.Text) / 100) * (CDbl(Me.TextBox身高.Text) / 100), "#0.0")
                 Me.TextBox结论.Text = Me.TextBox结论.Text & "正常值(" & 结论正常体重 & ")"
-                ' Bands are open at the top, so a BMI of exactly 24.9 counts as overweight, not
-                ' normal.
+                ' Bands are closed at the top, so a BMI of exactly 24.9 counts as normal.
                 If bmi < 18.5 Then
                     结论参数 = "偏瘦"
                     结论差1 = "正常体重"
                     显示偏瘦结论()
-                ElseIf bmi < 24.9 Then
+                ElseIf bmi <= 24.9 Then
                     结论参数 = "正常"
                     结论差1 = "正常体重范围"
                     显示正常结论()
-                ElseIf bmi < 29.9 Then
+                ElseIf bmi <= 29.9 Then
                     结论参数 = "超重"
                     结论差1 = "肥胖"
                     显示超重结论()
-                ElseIf bmi < 34.9 Then
+                ElseIf bmi <= 34.9 Then
                     结论参数 = "肥胖1度"
                     结论差1 = "超重"
                     显示超重结论()
-                ElseIf bmi < 39.9 Then
+                ElseIf bmi <= 39.9 Then
                     结论参数 = "肥胖2度"
                     结论差1 = "超重"
                     显示超重结论()
-                ElseIf bmi >= 39.9 Then
+                ElseIf bmi > 39.9 Then
                     结论参数 = "肥胖3度"
                     结论差1 = "超重"
                     显示超重结论()

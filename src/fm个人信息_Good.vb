@@ -36,6 +36,7 @@ Public Class fm个人信息_Good
     Private Sub Btn_他她迷_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_他她迷.Click
         Dim f As New fm他她迷
         Call f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub MenuItem_Return_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem_Return.Click

@@ -33,6 +33,9 @@ Public Class CalculatorTests
         form = Bmi("100", "170")
         Assert.Contains("处于肥胖1度状态", form.TextBox结论.Text)
         form.Close()
+        form = Bmi("72", "170")
+        Assert.Contains("体质指数为24.9，您的体重处于正常状态", form.TextBox结论.Text)
+        form.Close()
     End Sub
 
     <Fact>
@@ -86,6 +89,22 @@ Public Class CalculatorTests
         Assert.False(form.Txt_臀围.Visible)
         Assert.Equal({"", "", "", "", "", ""}, {form.Txt_weight.Text, form.Txt_Height.Text, form.Txt_neck.Text,
                                                 form.Txt_abdomen.Text, form.Txt_臀围.Text, form.Txt_result.Text})
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BodyFatRefusesAWaistThatLeavesNothingAboveTheNeck()
+        Dim form As New fm体脂率计算
+        form.Show()
+        SetBodyFat(form, "70", "175", "40", "40")
+        Dim d = Dialogs.Answer(Sub() form.Btn_computer.PerformClick())
+        Assert.Equal("腹围：41～130之间的整数！", d.Texts.Single())
+        form.Rdo_girl.Checked = True
+        SetBodyFat(form, "60", "162", "100", "30")
+        form.Txt_臀围.Text = "60"
+        d = Dialogs.Answer(Sub() form.Btn_computer.PerformClick())
+        Assert.Equal("臀围：71～130之间的整数！", d.Texts.Single())
+        Assert.Equal("0", form.Txt_result.Text)
         form.Close()
     End Sub
 
@@ -196,6 +215,13 @@ Public Class CalculatorTests
         Dialogs.Answer(Sub() form.bt_xuanze.PerformClick(), Sub(f) CType(f, fmAddSport).MenuItem_Return.PerformClick())
         Assert.False(form.bt_jisuan.Enabled)
         Assert.True(form.bt_xuanze.Enabled)
+
+        ' The next pick after a cancelled one reads its inputs again.
+        Dialogs.Answer(Sub() form.bt_xuanze.PerformClick(), PickSport(0, 1))
+        form.txt_weight.Text = "60"
+        form.txt_time.Text = "30"
+        form.bt_jisuan.PerformClick()
+        Assert.Equal("运动耗能:能量耗费为:90千卡折合为:10克相当于:60%。", form.txt_show.Text)
         form.Close()
     End Sub
 End Class

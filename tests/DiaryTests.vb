@@ -100,6 +100,31 @@ Public Class DiaryTests
     End Sub
 
     <Fact>
+    Public Sub AddStaysOffWhileAnEditIsOpen()
+        Dim form = OpenDiary()
+        ClickSetting(form, form.Btn_Add)
+        Save(form, "一")
+        ClickSetting(form, form.Btn_Update)
+        ' Leaving the note tab asks to save; declining the confirmation keeps the edit open.
+        Dialogs.Answer(Sub() form.TC_Set.SelectedTab = form.TP_Set, Dialogs.Yes, Dialogs.No)
+        form.Btn_Add.PerformClick()
+        form.TC_Set.SelectedIndex = 0
+        Save(form, "改")
+        Assert.Equal("编号/日期/孕周/infoToBeAdd%0/" & Now.ToString("yyyy-MM-dd") & "/20/改", Stored())
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithoutTheDataFileShowsTheFailure()
+        Dim form = OpenDiary()
+        ClickSetting(form, form.Btn_Add)
+        File.Delete(Path.Combine(PubClass.CurrentDirectory, "DataBase.Xml"))
+        Assert.Equal("添加记录失败", Save(form, "一").Texts.Last())
+        Assert.True(form.Btn_Save.Visible)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub NoteWithASeparatorIsRefused()
         Dim form = OpenDiary()
         For Each note In {"a%b", "a/b"}

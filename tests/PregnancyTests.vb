@@ -20,7 +20,7 @@ Public Class PregnancyTests
         Assert.Equal("您即将足月第20周", form.Txt_Week.Text)
         Assert.Equal(due.Year & "年" & due.Month & "月" & due.Day & "日" & AppClass.Get生肖(due), form.Txt_预产期.Text)
         Assert.Equal("140 天", form.Txt_HaveDays.Text)
-        Assert.StartsWith(CStr(DateDiff(DateInterval.Day, Now, due)) & "，", form.Txt_NeedDays.Text)
+        Assert.Equal("距离满产期还有 " & DateDiff(DateInterval.Day, Now, due) & " 天", form.Txt_NeedDays.Text)
         Assert.Equal(AppClass.get提示(20, 140), form.Txt_提示.Text)
         form.Close()
     End Sub
@@ -41,6 +41,9 @@ Public Class PregnancyTests
         Assert.Equal({0, 2, 3}, {AppClass.GetWeek(0), AppClass.GetWeek(14), AppClass.GetWeek(15)})
         Assert.Equal({"摩羯座", "水瓶座", "金牛座"}, {AppClass.Get生肖(#1/5/2024#), AppClass.Get生肖(#1/20/2024#), AppClass.Get生肖(#5/5/2027#)})
         Assert.Null(AppClass.get提示(41, 287))
+        Assert.StartsWith("您已经度过20天了", AppClass.get提示(3, 20))
+        Assert.Equal(New Short() {1, 7, 11, 12, 12}, {AppClass.XingZuoPanDuan(#1/25/1990#), AppClass.XingZuoPanDuan(#8/10/2026#),
+                                                     AppClass.XingZuoPanDuan(#12/21/2001#), AppClass.XingZuoPanDuan(#12/30/1985#), AppClass.XingZuoPanDuan(#1/5/2027#)})
     End Sub
 
     <Fact>
@@ -71,7 +74,7 @@ Public Class PregnancyTests
         form.Btn_Ok.PerformClick()
         Assert.StartsWith("第20周体重检查：", form.Txt_Note.Text)
         Assert.Contains("相差2", form.Txt_Note.Text)
-        Assert.EndsWith("之差为0.80.8", form.Txt_Note.Text)
+        Assert.EndsWith("之差为-20.8", form.Txt_Note.Text)
 
         form.Txt_CurrentWeight.Text = ""
         Dim d = Dialogs.Answer(Sub() form.Btn_Ok.PerformClick())
