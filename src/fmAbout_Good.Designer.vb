@@ -55,9 +55,9 @@ Partial Public Class fmAbout_Good
         Me.CommonADView1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.CommonADView1.Location = New System.Drawing.Point(0, 220)
         Me.CommonADView1.Name = ""
-        Me.CommonADView1.s("")
+        Me.CommonADView1.AppID = ""
         Me.CommonADView1.Size = New System.Drawing.Size(240, 48)
-        Me.CommonADView1.w(20000)
+        Me.CommonADView1.RefreshInterval = 20000
         Me.CommonADView1.TabIndex = 57
         '
         'fmAbout_Good

@@ -165,7 +165,7 @@ Partial Class fmToday
         Me.CommonADView1.Name = "CommonADView1"
         Me.CommonADView1.AppID = "YOUR_APP_ID"
         Me.CommonADView1.Size = New System.Drawing.Size(240, 48)
-        Me.CommonADView1.Interval = 20000
+        Me.CommonADView1.RefreshInterval = 20000
         Me.CommonADView1.TabIndex = 59
         '
         'fmToday

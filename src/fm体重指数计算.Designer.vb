@@ -116,9 +116,9 @@ Partial Class fm体重指数计算
         Me.CommonADView1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.CommonADView1.Location = New System.Drawing.Point(0, 220)
         Me.CommonADView1.Name = "CommonADView1"
-        Me.CommonADView1.s("http://app.teleadm.cn/res/images/ad_gym_vender.jpg")
+        Me.CommonADView1.AppID = "http://app.teleadm.cn/res/images/ad_gym_vender.jpg"
         Me.CommonADView1.Size = New System.Drawing.Size(240, 48)
-        Me.CommonADView1.w(20000)
+        Me.CommonADView1.RefreshInterval = 20000
         Me.CommonADView1.TabIndex = 13
         '
         'fm体重指数计算

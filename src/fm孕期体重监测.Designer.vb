@@ -171,9 +171,9 @@ Partial Class fm孕期体重监测
         Me.CommonADView1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.CommonADView1.Location = New System.Drawing.Point(0, 220)
         Me.CommonADView1.Name = "CommonADView1"
-        Me.CommonADView1.s(Nothing)
+        Me.CommonADView1.AppID = Nothing
         Me.CommonADView1.Size = New System.Drawing.Size(240, 48)
-        Me.CommonADView1.w(20000)
+        Me.CommonADView1.RefreshInterval = 20000
         Me.CommonADView1.TabIndex = 62
         '
         'fm孕期体重监测

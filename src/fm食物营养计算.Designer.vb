@@ -166,9 +166,9 @@ Partial Class fm食物营养计算
         Me.CommonADView1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.CommonADView1.Location = New System.Drawing.Point(0, 220)
         Me.CommonADView1.Name = "CommonADView1"
-        Me.CommonADView1.s("YOUR_AD_ID")
+        Me.CommonADView1.AppID = "YOUR_AD_ID"
         Me.CommonADView1.Size = New System.Drawing.Size(240, 48)
-        Me.CommonADView1.w(20000)
+        Me.CommonADView1.RefreshInterval = 20000
         Me.CommonADView1.TabIndex = 44
         '
         'fm食物营养计算

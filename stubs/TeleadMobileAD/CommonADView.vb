@@ -6,22 +6,5 @@ Namespace TeleadMobileAD
 
         Public Property AppID As String
         Public Property RefreshInterval As Integer
-
-        Public Property Interval As Integer
-            Get
-                Return RefreshInterval
-            End Get
-            Set(ByVal value As Integer)
-                RefreshInterval = value
-            End Set
-        End Property
-
-        Public Sub s(ByVal appId As String)
-            Me.AppID = appId
-        End Sub
-
-        Public Sub w(ByVal interval As Integer)
-            RefreshInterval = interval
-        End Sub
     End Class
 End Namespace
