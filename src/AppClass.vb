@@ -7,8 +7,8 @@ Public Class AppClass
     Sub New()
 
     End Sub
-    Public Shared Function Get生肖(ByVal MyDate As Date) As String
-        Dim 生肖 As String
+    Public Shared Function Get星座(ByVal MyDate As Date) As String
+        Dim 星座 As String
         Dim 日期 As Integer
         Dim 日期1, 日期2 As String
         Dim 月 As String
@@ -24,31 +24,31 @@ Public Class AppClass
         ' Dates between 1222 and 119 match no range here, so they fall through to the final
         ' branch.
         If 日期 >= 120 And 日期 <= 218 Then
-            生肖 = "水瓶座"
+            星座 = "水瓶座"
         ElseIf 日期 >= 219 And 日期 <= 320 Then
-            生肖 = "双鱼座"
+            星座 = "双鱼座"
         ElseIf 日期 >= 321 And 日期 <= 420 Then
-            生肖 = "白羊座"
+            星座 = "白羊座"
         ElseIf 日期 >= 421 And 日期 <= 520 Then
-            生肖 = "金牛座"
+            星座 = "金牛座"
         ElseIf 日期 >= 521 And 日期 <= 621 Then
-            生肖 = "双子座"
+            星座 = "双子座"
         ElseIf 日期 >= 622 And 日期 <= 722 Then
-            生肖 = "巨蟹座"
+            星座 = "巨蟹座"
         ElseIf 日期 >= 723 And 日期 <= 822 Then
-            生肖 = "狮子座"
+            星座 = "狮子座"
         ElseIf 日期 >= 823 And 日期 <= 922 Then
-            生肖 = "处女座"
+            星座 = "处女座"
         ElseIf 日期 >= 923 And 日期 <= 1022 Then
-            生肖 = "天秤座"
+            星座 = "天秤座"
         ElseIf 日期 >= 1023 And 日期 <= 1121 Then
-            生肖 = "天蝎座"
+            星座 = "天蝎座"
         ElseIf 日期 >= 1121 And 日期 <= 1221 Then
-            生肖 = "射手座"
+            星座 = "射手座"
         Else
-            生肖 = "摩羯座"
+            星座 = "摩羯座"
         End If
-        Return 生肖
+        Return 星座
 
     End Function
     Public Shared Function Get预产期(ByVal Mydate As Date) As Date

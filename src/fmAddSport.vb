@@ -16,7 +16,7 @@ Partial Public Class fmAddSport
     Private textcol1 As DataGridTextBoxColumn  ' 注意是GRID
 
     '动态生成列表 Listview
-    Private Sub fmAddSport_Load(ByVal s As Object, ByVal w As System.EventArgs) Handles MyBase.Load
+    Private Sub fmAddSport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ds As DataView
         Dim cav As String
         Dim i As Integer
@@ -55,7 +55,7 @@ Partial Public Class fmAddSport
 
     End Sub
 
-    Private Sub ListViewClass_SelectedIndexChanged(ByVal s As Object, ByVal e As System.EventArgs) Handles ListViewClass.SelectedIndexChanged
+    Private Sub ListViewClass_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewClass.SelectedIndexChanged
         Dim i As Integer
         Dim mytextINT As Int16
         Dim iArray() As String
@@ -117,7 +117,7 @@ Partial Public Class fmAddSport
 
     End Sub
 
-    Private Sub MenuItem_Return_Click(ByVal s As Object, ByVal e As System.EventArgs) Handles MenuItem_Return.Click
+    Private Sub MenuItem_Return_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem_Return.Click
 
         '首先判断是否是DataGrid,如果是则变为Listview,
         If Me.ListViewClass.Visible = True Then
@@ -130,7 +130,7 @@ Partial Public Class fmAddSport
 
     End Sub
 
-    Private Sub MenuItem_OK_Click(ByVal s As Object, ByVal e As System.EventArgs) Handles MenuItem_OK.Click
+    Private Sub MenuItem_OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem_OK.Click
         Try
             ' The name goes to myid and the speed to mycaAct; if no row can be read, the
             ' window stays open.

@@ -27,11 +27,11 @@ Partial Class fmMain_Good
         Me.Menu准备期 = New System.Windows.Forms.MenuItem()
         Me.Menu妊娠期 = New System.Windows.Forms.MenuItem()
         Me.Menu计算器 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem()
+        Me.Menu胎儿大小计算器 = New System.Windows.Forms.MenuItem()
         Me.Menu退出 = New System.Windows.Forms.MenuItem()
         Me.Menu系统 = New System.Windows.Forms.MenuItem()
         Me.Menu帮助 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.Menu预产期计算器 = New System.Windows.Forms.MenuItem()
         Me.Menu关于 = New System.Windows.Forms.MenuItem()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.CommonADView1 = New TeleadMobileAD.CommonADView()
@@ -47,7 +47,7 @@ Partial Class fmMain_Good
         Me.Menu选项.MenuItems.Add(Me.Menu准备期)
         Me.Menu选项.MenuItems.Add(Me.Menu妊娠期)
         Me.Menu选项.MenuItems.Add(Me.Menu计算器)
-        Me.Menu选项.MenuItems.Add(Me.MenuItem3)
+        Me.Menu选项.MenuItems.Add(Me.Menu胎儿大小计算器)
         Me.Menu选项.MenuItems.Add(Me.Menu退出)
         Me.Menu选项.Text = "选项"
         '
@@ -63,9 +63,9 @@ Partial Class fmMain_Good
         '
         Me.Menu计算器.Text = "计算器"
         '
-        'MenuItem3
+        'Menu胎儿大小计算器
         '
-        Me.MenuItem3.Text = "胎儿大小计算器"
+        Me.Menu胎儿大小计算器.Text = "胎儿大小计算器"
         '
         'Menu退出
         '
@@ -74,7 +74,7 @@ Partial Class fmMain_Good
         'Menu系统
         '
         Me.Menu系统.MenuItems.Add(Me.Menu帮助)
-        Me.Menu系统.MenuItems.Add(Me.MenuItem1)
+        Me.Menu系统.MenuItems.Add(Me.Menu预产期计算器)
         Me.Menu系统.MenuItems.Add(Me.Menu关于)
         Me.Menu系统.Text = "系统"
         '
@@ -82,9 +82,9 @@ Partial Class fmMain_Good
         '
         Me.Menu帮助.Text = "帮助"
         '
-        'MenuItem1
+        'Menu预产期计算器
         '
-        Me.MenuItem1.Text = "预产期计算器(&B)"
+        Me.Menu预产期计算器.Text = "预产期计算器(&B)"
         '
         'Menu关于
         '
@@ -132,8 +132,8 @@ Partial Class fmMain_Good
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Menu帮助 As System.Windows.Forms.MenuItem
     Friend WithEvents Menu关于 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu预产期计算器 As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu胎儿大小计算器 As System.Windows.Forms.MenuItem
     Friend WithEvents Menu退出 As System.Windows.Forms.MenuItem
     Friend WithEvents CommonADView1 As TeleadMobileAD.CommonADView
 End Class

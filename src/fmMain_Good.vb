@@ -15,7 +15,7 @@ Partial Public Class fmMain_Good
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fmMain_Good_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PubClass.ScreenHeight = CShort(Screen.PrimaryScreen.WorkingArea.Height) '记录下屏幕的高度，后面用于设置活动区的位置
 
         ' Only a width of 480 sets myPI. Any other width leaves it at its existing value.
@@ -83,7 +83,7 @@ Partial Public Class fmMain_Good
         f.Dispose()
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+    Private Sub Menu胎儿大小计算器_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu胎儿大小计算器.Click
         Dim t As New fm胎儿成长表
         Call t.ShowDialog()
         t.Dispose()
@@ -95,7 +95,7 @@ Partial Public Class fmMain_Good
         d.Dispose()
     End Sub
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub Menu预产期计算器_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu预产期计算器.Click
         Dim y As New fmToday
         y.StartDate = AppClass.StartDate
         Call y.ShowDialog()

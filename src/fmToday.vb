@@ -20,7 +20,7 @@ Public Class fmToday
         ' Appends to the designer text, keeping its prefix before the date.
         LabelDateTime.Text = LabelDateTime.Text & Now.Year & "年" & Now.Month & "月" & Now.Day & "日"
         Txt_Week.Text = "您即将足月第" & AppClass.GetWeek(days) & "周"
-        Txt_预产期.Text = preDate.Year & "年" & preDate.Month & "月" & preDate.Day & "日" & AppClass.Get生肖(preDate)
+        Txt_预产期.Text = preDate.Year & "年" & preDate.Month & "月" & preDate.Day & "日" & AppClass.Get星座(preDate)
         Txt_末次月经.Text = StartDate.Year & "年" & StartDate.Month & "月" & StartDate.Day
         Txt_HaveDays.Text = days & " 天"
         Txt_NeedDays.Text = DateDiff(DateInterval.Day, Now, preDate)

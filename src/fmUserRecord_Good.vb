@@ -178,7 +178,7 @@ Public Class fmUserRecord_Good
             Lbl_Else.Text &= ""
             Lbl_Else.Text &= "" & MyDate.Year & "年" & MyDate.Month & "月" & MyDate.Day & "日"
             Lbl_Else.Text &= ""
-            Lbl_Else.Text = Lbl_Else.Text & "" & AppClass.Get生肖(MyDate) & ""
+            Lbl_Else.Text = Lbl_Else.Text & "" & AppClass.Get星座(MyDate) & ""
             Lbl_Else.Text &= ""
             ' A negative count means MyDate has already passed, so no remaining days are shown.
             If DateDiff(DateInterval.Day, value, MyDate) < 0 Then

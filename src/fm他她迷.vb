@@ -1,6 +1,6 @@
 Public Class fm他她迷
 
-    Private Sub Xxx_他她迷_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fm他她迷_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '年龄
         For I As Integer = 18 To 45
             Cbo_Age.Items.Add(I)

@@ -15,7 +15,7 @@ Public Class fm体脂率计算
     '生成结论
     Private _结论 As String
 
-    Private Sub Control_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub fm体脂率计算_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         PubClass.SetTextBoxAsDigitalInput(Txt_weight, "")
         PubClass.SetTextBoxAsDigitalInput(Txt_Height, "")
         PubClass.SetTextBoxAsDigitalInput(Txt_neck, "")
@@ -66,7 +66,7 @@ Public Class fm体脂率计算
         Return True
     End Function
 
-    Private Sub radioButton1_Checked(ByVal sender As Object, ByVal e As EventArgs) Handles Rdo_girl.CheckedChanged
+    Private Sub Rdo_girl_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Rdo_girl.CheckedChanged
         Me.Label_臀围.Visible = Me.Rdo_girl.Checked
         Me.Txt_臀围.Visible = Me.Rdo_girl.Checked
     End Sub
@@ -160,7 +160,7 @@ Public Class fm体脂率计算
         End If
     End Sub
 
-    Private Sub radiobutton6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Rdb_Lw.CheckedChanged
+    Private Sub Rdb_Lw_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Rdb_Lw.CheckedChanged
         If Me.Rdb_Lw.Checked Then
             Txt_result.Text = CStr(_去脂体重)
             Label_体脂率.Text = ""

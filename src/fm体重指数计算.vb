@@ -11,7 +11,7 @@ Public Class fm体重指数计算
         InitializeComponent()
     End Sub
 
-    Private Sub fm体质指数计算_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fm体重指数计算_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PubClass.SetTextBoxAsDigitalInput(TextBox体重, "")
         PubClass.SetTextBoxAsDigitalInput(TextBox身高, "")
 

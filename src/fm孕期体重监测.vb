@@ -15,7 +15,7 @@ Public Class fm孕期体重监测
 
     End Sub
 
-    Private Sub fm孕期体重监测_Load(ByVal s As Object, ByVal w As System.EventArgs) Handles MyBase.Load
+    Private Sub fm孕期体重监测_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dt = PubClass.GetTable(PubClass.myWeek)
         PubClass.SetTextBoxAsDigitalInput(Txt_OldWeight, "")
         PubClass.SetTextBoxAsDigitalInput(Txt_CurrentWeight, "")
@@ -47,7 +47,7 @@ Public Class fm孕期体重监测
 
     End Sub
 
-    Private Sub Btn_Ok_Click(ByVal s As Object, ByVal w As System.EventArgs) Handles Btn_Ok.Click
+    Private Sub Btn_Ok_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Ok.Click
         ' Assigning the text to Decimal throws on empty or non-numeric input, which lands in the
         ' Catch.
         Try
@@ -88,14 +88,14 @@ Public Class fm孕期体重监测
         End If
     End Sub
 
-    Private Sub Btn_ReSet_Click(ByVal s As Object, _
-        ByVal w As System.EventArgs) Handles Btn_ReSet.Click
+    Private Sub Btn_ReSet_Click(ByVal sender As Object, _
+        ByVal e As System.EventArgs) Handles Btn_ReSet.Click
         '数值置空
         Txt_OldWeight.Text = ""
         Txt_CurrentWeight.Text = ""
     End Sub
 
-    Private Sub Btn_Return_Click(ByVal s As Object, ByVal w As System.EventArgs) Handles Btn_Return.Click
+    Private Sub Btn_Return_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Return.Click
         '返回
         Me.Close()
     End Sub

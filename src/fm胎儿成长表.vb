@@ -3,7 +3,7 @@ Public Class fm胎儿成长表
 
     Private CHgnIndDq As DataTable
 
-    Private Sub fm胎儿模板_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fm胎儿成长表_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CHgnIndDq = PubClass.GetTable(PubClass.myWeekWeightHeight)
         DataGrid1.DataSource = CHgnIndDq
         ' Widths are computed only at load, each column taking 30% of the grid width; a 240-wide

@@ -24,7 +24,7 @@ Public Class fm选择食物
         InitializeComponent()
     End Sub
 
-    Private Sub fm选择食物_Load(ByVal s As Object, ByVal w As System.EventArgs) Handles MyBase.Load
+    Private Sub fm选择食物_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PubClass.SetTextBoxAsDigitalInput(Txt_code, "")
         PubClass.SetTextBoxAsDigitalInput(Txt_weight, "")
         FoodsAllTable = GetTable(PubClass.myArrayFoods)
@@ -88,7 +88,7 @@ Public Class fm选择食物
         End If
     End Sub
 
-    Private Sub Btn_select_Click(ByVal s As Object, ByVal w As System.EventArgs) Handles Btn_select.Click
+    Private Sub Btn_select_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_select.Click
         ' The grid is cleared first, so any rejected input below leaves it empty instead of
         ' showing old results.
         DataGrid食物列表.DataSource = Nothing
@@ -127,7 +127,7 @@ Public Class fm选择食物
         End If
     End Sub
 
-    Private Sub Btn_add_Click(ByVal s As Object, ByVal w As System.EventArgs) Handles Btn_add.Click
+    Private Sub Btn_add_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_add.Click
         If DataGrid食物列表.CurrentRowIndex <> -1 Then
             If PubClass.CheckInput("重量", Txt_weight.Text, 0.1D, 10000, False) Then
                 ' Columns 1 to 5 are read by position and converted to Double. Text that is not
@@ -146,7 +146,7 @@ Public Class fm选择食物
     End Sub
 
 
-    Private Sub Btn_return_Click(ByVal s As Object, ByVal w As System.EventArgs) Handles Btn_return.Click
+    Private Sub Btn_return_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_return.Click
         ' After Cancel, the public result fields are left unchanged.
         Me.DialogResult = DialogResult.Cancel
     End Sub

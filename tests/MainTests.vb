@@ -42,7 +42,7 @@ Public Class MainTests
         Dim main As New fmMain_Good
         main.Show()
         Dim opened As New List(Of String)
-        For Each item In {main.Menu准备期, main.Menu妊娠期, main.Menu计算器, main.MenuItem3, main.Menu帮助, main.MenuItem1, main.Menu关于}
+        For Each item In {main.Menu准备期, main.Menu妊娠期, main.Menu计算器, main.Menu胎儿大小计算器, main.Menu帮助, main.Menu预产期计算器, main.Menu关于}
             opened.AddRange(Dialogs.Answer(Sub() item.PerformClick()).Texts)
         Next
         Assert.Equal({"fm个人信息_Good", "fm妊娠期", "fm计算器", "fm胎儿成长表", "fmHelp_Good", "fmToday", "fmAbout_Good"}, opened)

@@ -18,7 +18,7 @@ Public Class PregnancyTests
         Dim due = AppClass.Get预产期(form.StartDate)
         Assert.Equal("今天是" & Now.Year & "年" & Now.Month & "月" & Now.Day & "日", form.LabelDateTime.Text)
         Assert.Equal("您即将足月第20周", form.Txt_Week.Text)
-        Assert.Equal(due.Year & "年" & due.Month & "月" & due.Day & "日" & AppClass.Get生肖(due), form.Txt_预产期.Text)
+        Assert.Equal(due.Year & "年" & due.Month & "月" & due.Day & "日" & AppClass.Get星座(due), form.Txt_预产期.Text)
         Assert.Equal("140 天", form.Txt_HaveDays.Text)
         Assert.Equal("距离满产期还有 " & DateDiff(DateInterval.Day, Now, due) & " 天", form.Txt_NeedDays.Text)
         Assert.Equal(AppClass.get提示(20, 140), form.Txt_提示.Text)
@@ -39,7 +39,7 @@ Public Class PregnancyTests
         Assert.Equal(#12/8/2023#, AppClass.Get预产期(#3/1/2023#))
         Assert.Equal(#2/17/2024#, AppClass.Get预产期(#5/10/2023#))
         Assert.Equal({0, 2, 3}, {AppClass.GetWeek(0), AppClass.GetWeek(14), AppClass.GetWeek(15)})
-        Assert.Equal({"摩羯座", "水瓶座", "金牛座"}, {AppClass.Get生肖(#1/5/2024#), AppClass.Get生肖(#1/20/2024#), AppClass.Get生肖(#5/5/2027#)})
+        Assert.Equal({"摩羯座", "水瓶座", "金牛座"}, {AppClass.Get星座(#1/5/2024#), AppClass.Get星座(#1/20/2024#), AppClass.Get星座(#5/5/2027#)})
         Assert.Null(AppClass.get提示(41, 287))
         Assert.StartsWith("您已经度过20天了", AppClass.get提示(3, 20))
         Assert.Equal(New Short() {1, 7, 11, 12, 12}, {AppClass.XingZuoPanDuan(#1/25/1990#), AppClass.XingZuoPanDuan(#8/10/2026#),
