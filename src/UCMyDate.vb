@@ -1,6 +1,6 @@
 Public Class UCMyDate
 
-    Private JI As Label
+    Private DayLabel As Label
 
     Public Sub New()
 
@@ -34,13 +34,13 @@ Public Class UCMyDate
             End If
 
             '創建日Label
-            JI = New Label
-            JI.Name = "Label" & CStr(II) '創建Label的Name屬性
-            JI.Width = 30
-            JI.Height = 21
-            JI.BackColor = Color.White
-            JI.Location = New Point(General_X, General_Y)
-            Panel1.Controls.Add(JI)
+            DayLabel = New Label
+            DayLabel.Name = "Label" & CStr(II) '創建Label的Name屬性
+            DayLabel.Width = 30
+            DayLabel.Height = 21
+            DayLabel.BackColor = Color.White
+            DayLabel.Location = New Point(General_X, General_Y)
+            Panel1.Controls.Add(DayLabel)
             General_X = General_X + 32
 
         Next II
@@ -114,7 +114,7 @@ Public Class UCMyDate
     Public Sub GetMonthDate(ByVal Year As Integer, ByVal month As Integer)
 
         '創建一個日期 July 14, 2007
-        Dim JK As Integer
+        Dim FirstCell As Integer
         Dim MyDate As DateTime = CDate(CStr(Year) & "-" & month & "-1")   '獲得相應的年月相匹配的時間值,賦值到變量MyDate中
 
         Dim DaysInMonth As Integer '檢查這個日期在該月有多少天 
@@ -123,24 +123,24 @@ Public Class UCMyDate
         Dim JLabel As Label
 
 
-        ' JK is the column of day 1, with Monday as column 0. A month starting on Wednesday puts
+        ' FirstCell is the column of day 1, with Monday as column 0. A month starting on Wednesday puts
         ' day 1 in Label2.
         Select Case MyDate.DayOfWeek '檢查這個日期是星期幾 October 5, 2019
 
             Case DayOfWeek.Monday   '本月1日是星期一
-                JK = 0
+                FirstCell = 0
             Case DayOfWeek.Tuesday  '本月1日是星期二
-                JK = 1
+                FirstCell = 1
             Case DayOfWeek.Wednesday '本月1日是星期三
-                JK = 2
+                FirstCell = 2
             Case DayOfWeek.Thursday  '本月1日是星期四
-                JK = 3
+                FirstCell = 3
             Case DayOfWeek.Friday   '本月1日是星期五
-                JK = 4
+                FirstCell = 4
             Case DayOfWeek.Saturday  '本月1日是星期六
-                JK = 5
+                FirstCell = 5
             Case DayOfWeek.Sunday  '本月1日是星期日
-                JK = 6
+                FirstCell = 6
         End Select
 
 
@@ -164,7 +164,7 @@ Public Class UCMyDate
 
         Next I
 
-        For I = 0 To JK - 1
+        For I = 0 To FirstCell - 1
 
             GetControlFromName("Label" & CStr(I)).Visible = False
 
@@ -177,13 +177,13 @@ Public Class UCMyDate
         Next I
 
 
-        ' This is the last cell index. For a 31-day month starting on Sunday, JK is 6 and the last
+        ' This is the last cell index. For a 31-day month starting on Sunday, FirstCell is 6 and the last
         ' cell is 36, so the 42 cells always suffice.
-        Dim sexxual As Integer = JK + DaysInMonth - 1
+        Dim LastCell As Integer = FirstCell + DaysInMonth - 1
 
         ' Runs after the hiding loops, so every day cell is shown again even if a loop above hid
         ' it.
-        For X = JK To sexxual
+        For X = FirstCell To LastCell
 
 
             JLabel = GetControlFromName("Label" & X)
@@ -191,7 +191,7 @@ Public Class UCMyDate
 
             JLabel.Visible = True
 
-            JLabel.Text = CStr(X - JK + 1)
+            JLabel.Text = CStr(X - FirstCell + 1)
 
             JLabel.TextAlign = ContentAlignment.TopCenter
 

@@ -11,19 +11,19 @@ Partial Public Class fmAddSport
     End Sub
 
     Public myid As String
-    Public mycaAct As String
+    Public mySportName As String
     Private MytableStyle As DataGridTableStyle
     Private textcol1 As DataGridTextBoxColumn  ' 注意是GRID
 
     '动态生成列表 Listview
     Private Sub fmAddSport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ds As DataView
-        Dim cav As String
+        Dim code As String
         Dim i As Integer
-        Dim car As ListViewItem
-        Dim amt As Int16
-        Dim iStr As String
-        Dim iArraay() As String
+        Dim item As ListViewItem
+        Dim index As Int16
+        Dim typeName As String
+        Dim iArray() As String
         Dim Mytable As DataTable
         Dim j As Integer
 
@@ -34,23 +34,23 @@ Partial Public Class fmAddSport
         ' The first eight entries are the types, split on "§": field 0 is the name and field 2
         ' the code.
         For i = 0 To 7
-            iArraay = PubClass.myArraySports(i).Split("§"c)
+            iArray = PubClass.myArraySports(i).Split("§"c)
             Mytable.Rows.Add(New Object() {})
-            Mytable.Rows(Mytable.Rows.Count - 1)("运动类型") = iArraay(0)
-            Mytable.Rows(Mytable.Rows.Count - 1)("代号") = iArraay(2)
+            Mytable.Rows(Mytable.Rows.Count - 1)("运动类型") = iArray(0)
+            Mytable.Rows(Mytable.Rows.Count - 1)("代号") = iArray(2)
         Next i
 
         ds = Mytable.DefaultView
 
         For j = 0 To ds.Count - 1
-            amt = CShort(ListViewClass.Items.Count)
-            car = New ListViewItem
-            Me.ListViewClass.Items.Add(car)
-            iStr = ds(j).Item("运动类型").ToString
-            cav = ds(j).Item("代号").ToString
-            ListViewClass.Items(amt).Text = iStr
+            index = CShort(ListViewClass.Items.Count)
+            item = New ListViewItem
+            Me.ListViewClass.Items.Add(item)
+            typeName = ds(j).Item("运动类型").ToString
+            code = ds(j).Item("代号").ToString
+            ListViewClass.Items(index).Text = typeName
             ' The code goes in the ID column, whose width is 0, so it stays hidden.
-            ListViewClass.Items(amt).SubItems.Add(cav)
+            ListViewClass.Items(index).SubItems.Add(code)
         Next j
 
     End Sub
@@ -107,12 +107,12 @@ Partial Public Class fmAddSport
     End Sub
 
     Private Sub AddColumn(ByVal headText As String, ByVal mappingName As String, ByVal _
-  modth As Short)
+  width As Short)
 
         textcol1 = New DataGridTextBoxColumn
         textcol1.HeaderText = headText
         textcol1.MappingName = mappingName
-        textcol1.Width = modth
+        textcol1.Width = width
         MytableStyle.GridColumnStyles.Add(textcol1)
 
     End Sub
@@ -132,10 +132,10 @@ Partial Public Class fmAddSport
 
     Private Sub MenuItem_OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem_OK.Click
         Try
-            ' The name goes to myid and the speed to mycaAct; if no row can be read, the
+            ' The id goes to myid and the speed's text to mySportName; if no row can be read, the
             ' window stays open.
             myid = DataGrid1(DataGrid1.CurrentRowIndex, 0).ToString
-            mycaAct = DataGrid1(DataGrid1.CurrentRowIndex, 1).ToString
+            mySportName = DataGrid1(DataGrid1.CurrentRowIndex, 1).ToString
             DialogResult = DialogResult.OK
         Catch ex As Exception
 

@@ -13,7 +13,7 @@ Public Class fmUserRecord_Good
     Public StartDate As Date
 #End Region
 #Region "私有变量"
-    Private T_result As Integer
+    Private DaysFromStart As Integer
     Private MyDate As Date
     Private CurrentPointer As Integer
     Private Newmode As Boolean
@@ -39,16 +39,16 @@ Public Class fmUserRecord_Good
         Dim myDataColumn As DataColumn
         Dim myDataTable As DataTable
         Dim strTemp() As String
-        Dim strSSL() As String
+        Dim strRecords() As String
         Try
             Dim ds As New DataSet
             ds.ReadXml(PubClass.CurrentDirectory & "\DataBase.Xml")  '读取XML文件内容
             ' The first "%" chunk holds the column names. Each later chunk is one row, with its
             ' values assigned to columns by position.
-            strSSL = ("" & ds.Tables(0).Rows(0).Item("infoToBeAdd").ToString).Split("%"c)
+            strRecords = ("" & ds.Tables(0).Rows(0).Item("infoToBeAdd").ToString).Split("%"c)
             myDataTable = New DataTable
-            For i = 0 To strSSL.Length - 1
-                strTemp = strSSL(i).Split("/"c)
+            For i = 0 To strRecords.Length - 1
+                strTemp = strRecords(i).Split("/"c)
                 If i = 0 Then
                     For j = 0 To strTemp.Length - 1
                         myDataColumn = New DataColumn
@@ -168,11 +168,11 @@ Public Class fmUserRecord_Good
         Set(ByVal value As Date)
             '设置提示信息
             Lbl_DateTime.Text = "开始日期:" & value.Year & "年" & value.Month & "月" & value.Day & "日    "
-            ' T_result is the number of days from StartDate to the shown date. For example, 1
+            ' DaysFromStart is the number of days from StartDate to the shown date. For example, 1
             ' March to 15 March gives 14, and a date before StartDate gives a negative value.
             ' Btn_Save stores the week derived from it.
-            T_result = CInt(DateDiff(DateInterval.Day, StartDate, value))
-            Lbl_Else.Text = "收缩峰:" & CStr(AppClass.GetWeek(T_result)) & "周"
+            DaysFromStart = CInt(DateDiff(DateInterval.Day, StartDate, value))
+            Lbl_Else.Text = "收缩峰:" & CStr(AppClass.GetWeek(DaysFromStart)) & "周"
             Lbl_Else.Text &= ""
             Lbl_Else.Text &= "开始日期:" & StartDate.Year & "年" & StartDate.Month & "月" & StartDate.Day & "日"
             Lbl_Else.Text &= ""
@@ -187,7 +187,7 @@ Public Class fmUserRecord_Good
                 Lbl_Else.Text = Lbl_Else.Text & "" & DateDiff(DateInterval.Day, value, MyDate) & ""
             End If
             Lbl_Else.Text &= ""
-            Lbl_Else.Text = Lbl_Else.Text & "" & T_result & "天"
+            Lbl_Else.Text = Lbl_Else.Text & "" & DaysFromStart & "天"
         End Set
     End Property
 
@@ -247,7 +247,7 @@ Public Class fmUserRecord_Good
 #Region "按钮事件"
     Private Sub Btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Add.Click
         Btn_Save.Text = ""
-        ' ShowDate runs with today's date so that T_result holds today's offset when the record is
+        ' ShowDate runs with today's date so that DaysFromStart holds today's offset when the record is
         ' saved.
         ShowDate = Now.Date
         Txt_Note.Text = Now.Year & "年" & Now.Month & "月" & Now.Day
@@ -272,7 +272,7 @@ Public Class fmUserRecord_Good
         End If
         If Newmode Then
             ' The stored date is taken from Now at save time, not from when Add was clicked.
-            If exSQL("添加", "", FormatDate(Now), CStr(AppClass.GetWeek(T_result)), Txt_Note.Text) Then
+            If exSQL("添加", "", FormatDate(Now), CStr(AppClass.GetWeek(DaysFromStart)), Txt_Note.Text) Then
                 Btn_Cancel_Click(sender, e)
             End If
         Else

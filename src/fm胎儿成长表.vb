@@ -1,11 +1,11 @@
 Public Class fm胎儿成长表
     Inherits System.Windows.Forms.Form
 
-    Private CHgnIndDq As DataTable
+    Private GrowthTable As DataTable
 
     Private Sub fm胎儿成长表_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        CHgnIndDq = PubClass.GetTable(PubClass.myWeekWeightHeight)
-        DataGrid1.DataSource = CHgnIndDq
+        GrowthTable = PubClass.GetTable(PubClass.myWeekWeightHeight)
+        DataGrid1.DataSource = GrowthTable
         ' Widths are computed only at load, each column taking 30% of the grid width; a 240-wide
         ' grid gives 72 each.
         PubClass.SetDataGridStyle(DataGrid1, New String() {"描述", "VerticalGridLines", "HeaderBackColor"}, CShort(DataGrid1.Width * 0.3), _

@@ -1,10 +1,10 @@
 Public Class fm运动耗能
-    Dim ThisMemId As String
-    Dim ThisMycaAct As String
-    Dim ThisSoptime As String
-    Dim ThisTimesum As Double = 0
+    Dim ThisSportId As String
+    Dim ThisSportName As String
+    Dim ThisRate As String
+    Dim ThisEnergy As Double = 0
     Dim ThisPowerSum As Double = 0
-    Dim ThisUPower As Double = 0
+    Dim ThisGrams As Double = 0
     Dim ThisTimes As Double = 0
     Dim openData As Boolean = True
     Dim OpenReadData As Boolean = True
@@ -29,14 +29,14 @@ Public Class fm运动耗能
         ' False so its entries stay in the sum.
         If openData Then
             txt_show.Text = ""
-            ThisTimesum = 0
+            ThisEnergy = 0
             ThisPowerSum = 0
-            ThisUPower = 0
+            ThisGrams = 0
             ThisTimes = 0
         End If
         frm = New fmAddSport
         If frm.ShowDialog = DialogResult.OK Then
-            ThisMemId = frm.myid
+            ThisSportId = frm.myid
             OpenReadData = True
         Else
             frm.Dispose()
@@ -48,19 +48,19 @@ Public Class fm运动耗能
             OpenReadData = False
             Exit Sub
         End If
-        ThisMycaAct = frm.mycaAct
+        ThisSportName = frm.mySportName
         frm.Dispose()
         ' Entries start at index 8; field 0 is the id and field 3 the rate.
         For i = 8 To PubClass.myArraySports.Length - 1
             myarray = PubClass.myArraySports(i).Split("§"c)
-            If myarray(0) = ThisMemId Then
-                ThisSoptime = myarray(3)
+            If myarray(0) = ThisSportId Then
+                ThisRate = myarray(3)
                 Exit For
             End If
         Next
         ' Without a rate only selection stays enabled, since both calculations need it.
-        If ThisSoptime <> "" Then
-            txt_name.Text = ThisMycaAct
+        If ThisRate <> "" Then
+            txt_name.Text = ThisSportName
             bt_xuanze.Enabled = False
             bt_jisuan.Enabled = True
             bt_add.Enabled = True
@@ -81,20 +81,20 @@ Public Class fm运动耗能
                 Exit Sub
             End If
             txt_show.Text = ""
-            ThisTimesum = 0
+            ThisEnergy = 0
             ' Energy is rate × weight × minutes; a rate of 0.05 at 60 and 30 minutes gives 90
             ' kcal.
-            ThisTimesum = CDbl(ThisSoptime.Trim) * CDbl(txt_weight.Text.Trim) * CDbl(txt_time.Text.Trim)
+            ThisEnergy = CDbl(ThisRate.Trim) * CDbl(txt_weight.Text.Trim) * CDbl(txt_time.Text.Trim)
             ' Adds this entry to the totals of entries already added and rounds to one decimal.
-            ThisPowerSum = CDbl(Format(ThisPowerSum + ThisTimesum, "0.0"))
+            ThisPowerSum = CDbl(Format(ThisPowerSum + ThisEnergy, "0.0"))
             ' 90 kcal / 9 gives 10.0 g.
-            ThisUPower = CDbl(Format(ThisPowerSum / 9, "0.0"))
+            ThisGrams = CDbl(Format(ThisPowerSum / 9, "0.0"))
             ' Dividing by 150 and rounding to 0.0 before the ×100 makes the percent move in steps
             ' of 10: 90 kcal gives 0.6, shown as 60%.
             ThisTimes = CDbl(Format(ThisPowerSum / 150, "0.0"))
             txt_show.Text = txt_show.Text & "运动耗能:"
             txt_show.Text = txt_show.Text & "能量耗费为:" & CStr(ThisPowerSum) & "千卡"
-            txt_show.Text = txt_show.Text & "折合为:" & CStr(ThisUPower) & "克"
+            txt_show.Text = txt_show.Text & "折合为:" & CStr(ThisGrams) & "克"
             txt_show.Text = txt_show.Text & "相当于:" & CStr(ThisTimes * 100) & "%"
             txt_show.Text = txt_show.Text & "。"
             txt_name.Text = ""
@@ -107,11 +107,11 @@ Public Class fm运动耗能
         Else
             txt_show.Text = ""
             ThisPowerSum = CDbl(Format(ThisPowerSum, "0.0"))
-            ThisUPower = CDbl(Format(ThisPowerSum / 9, "0.0"))
+            ThisGrams = CDbl(Format(ThisPowerSum / 9, "0.0"))
             ThisTimes = CDbl(Format(ThisPowerSum / 150, "0.0"))
             txt_show.Text = txt_show.Text & "运动耗能:"
             txt_show.Text = txt_show.Text & "能量耗费为:" & CStr(ThisPowerSum) & "千卡"
-            txt_show.Text = txt_show.Text & "折合为:" & CStr(ThisUPower) & "克"
+            txt_show.Text = txt_show.Text & "折合为:" & CStr(ThisGrams) & "克"
             txt_show.Text = txt_show.Text & "相当于:" & CStr(ThisTimes * 100) & "%"
             txt_show.Text = txt_show.Text & "。"
             txt_name.Text = ""
@@ -138,11 +138,11 @@ Public Class fm运动耗能
             Exit Sub
         End If
         bt_xuanze.Enabled = True
-        ThisTimesum = 0
-        ThisTimesum = CDbl(ThisSoptime.Trim) * CDbl(txt_weight.Text.Trim) * CDbl(txt_time.Text.Trim)
-        ThisPowerSum += ThisTimesum
+        ThisEnergy = 0
+        ThisEnergy = CDbl(ThisRate.Trim) * CDbl(txt_weight.Text.Trim) * CDbl(txt_time.Text.Trim)
+        ThisPowerSum += ThisEnergy
         txt_show.Text = txt_show.Text & "。"
-        txt_show.Text = txt_show.Text & "编号:" & ThisMemId & " 运动名称:" & ThisMycaAct & " 运动时间为:" & txt_time.Text & "分钟消耗" & CStr(ThisTimesum) & "千卡"
+        txt_show.Text = txt_show.Text & "编号:" & ThisSportId & " 运动名称:" & ThisSportName & " 运动时间为:" & txt_time.Text & "分钟消耗" & CStr(ThisEnergy) & "千卡"
         txt_name.Text = ""
         txt_time.Text = ""
         openData = False

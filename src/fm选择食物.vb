@@ -1,13 +1,13 @@
 Option Explicit
 Public Class fm选择食物
     Dim FoodsAllTable As DataTable
-    Dim GridCaption As DataView
+    Dim FoodsView As DataView
     Dim curr As Integer = 0
     Public FoodsName As String
     Public FoodsWeight As Double
     Public Energy As Double
-    Public DBZ As Double
-    Public ZF As Double
+    Public Protein As Double
+    Public Fat As Double
     Public Tang As Double
     Dim myloaddialog As fmLoadData
 
@@ -75,15 +75,15 @@ Public Class fm选择食物
     Private Sub gridviewfilter(ByVal s As String, Optional ByVal iscontain As Boolean = False, Optional ByVal isstartswith As Boolean = True)
         ' Single quotes are doubled so the text stays inside the filter's quoted literal.
         If s IsNot Nothing Then s = s.Replace("'", "''")
-        GridCaption = FoodsAllTable.DefaultView
+        FoodsView = FoodsAllTable.DefaultView
         If iscontain Then
             ' A class's codes are its number followed by two digits.
-            GridCaption.RowFilter = "[序号] like '" & s & "*' and len([序号]) = " & (s.Length + 2)
+            FoodsView.RowFilter = "[序号] like '" & s & "*' and len([序号]) = " & (s.Length + 2)
         Else
             If isstartswith Then
-                GridCaption.RowFilter = "[序号] like '" & s & "*'"
+                FoodsView.RowFilter = "[序号] like '" & s & "*'"
             Else
-                GridCaption.RowFilter = "[名称] like '*" & s & "'"
+                FoodsView.RowFilter = "[名称] like '*" & s & "'"
             End If
         End If
     End Sub
@@ -118,11 +118,11 @@ Public Class fm选择食物
 
         ' The header row must contain the columns "序号" and "名称". The style is mapped before the
         ' grid is bound, since binding is when the grid takes up its columns.
-        DataGrid食物列表.TableStyles(0).MappingName = GridCaption.Table.TableName
+        DataGrid食物列表.TableStyles(0).MappingName = FoodsView.Table.TableName
         DataGrid食物列表.TableStyles(0).GridColumnStyles(0).MappingName = "序号"
         DataGrid食物列表.TableStyles(0).GridColumnStyles(1).MappingName = "名称"
-        DataGrid食物列表.DataSource = GridCaption
-        If GridCaption.Count = 0 Then
+        DataGrid食物列表.DataSource = FoodsView
+        If FoodsView.Count = 0 Then
             MessageBox.Show("结果集内容为空", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
         End If
     End Sub
@@ -132,12 +132,12 @@ Public Class fm选择食物
             If PubClass.CheckInput("重量", Txt_weight.Text, 0.1D, 10000, False) Then
                 ' Columns 1 to 5 are read by position and converted to Double. Text that is not
                 ' numeric throws.
-                FoodsName = (GridCaption.Item(DataGrid食物列表.CurrentRowIndex))(1).ToString
+                FoodsName = (FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(1).ToString
                 FoodsWeight = Txt_weight.Text
-                Energy = ((GridCaption.Item(DataGrid食物列表.CurrentRowIndex))(2)).ToString
-                DBZ = ((GridCaption.Item(DataGrid食物列表.CurrentRowIndex))(3)).ToString
-                ZF = (GridCaption.Item(DataGrid食物列表.CurrentRowIndex))(4).ToString
-                Tang = (GridCaption.Item(DataGrid食物列表.CurrentRowIndex))(5).ToString
+                Energy = ((FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(2)).ToString
+                Protein = ((FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(3)).ToString
+                Fat = (FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(4).ToString
+                Tang = (FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(5).ToString
                 Me.DialogResult = DialogResult.OK
             End If
         Else

@@ -51,8 +51,8 @@ Public Class fm食物营养计算
 
             ' Values are per 100 g, so 250 kcal per 100 g at 40 g gives 100 kcal.
             mdecEnergy = (frm.Energy / 100) * CDec(frm.Txt_weight.Text)
-            mdecProtein = (frm.DBZ / 100) * CDec(frm.Txt_weight.Text)
-            mdecFat = (frm.ZF / 100) * CDec(frm.Txt_weight.Text)
+            mdecProtein = (frm.Protein / 100) * CDec(frm.Txt_weight.Text)
+            mdecFat = (frm.Fat / 100) * CDec(frm.Txt_weight.Text)
             mdecTang = (frm.Tang / 100) * CDec(frm.Txt_weight.Text)
 
             ' This column order is what the delete handler reads back; it differs from the order
