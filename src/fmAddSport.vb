@@ -59,7 +59,6 @@ Partial Public Class fmAddSport
         Dim i As Integer
         Dim mytextINT As Int16
         Dim iArray() As String
-        Dim danger As System.Exception
         Dim mytable As DataTable
 
         Try
@@ -67,7 +66,7 @@ Partial Public Class fmAddSport
             ' the grid is not shown.
             Dim iIndex As Int16 = CShort(Me.ListViewClass.FocusedItem.Index)
             mytextINT = CShort(Me.ListViewClass.Items(iIndex).SubItems(1).Text)
-        Catch danger
+        Catch ex As Exception
             Return
         End Try
 

@@ -1,4 +1,3 @@
-Imports VB = Microsoft.VisualBasic
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class fmMain_Good
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports VB = Microsoft.VisualBasic
 Imports TeleadMobileAD
 
 Partial Public Class fmMain_Good

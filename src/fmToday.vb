@@ -24,7 +24,7 @@ Public Class fmToday
         Txt_末次月经.Text = StartDate.Year & "年" & StartDate.Month & "月" & StartDate.Day
         Txt_HaveDays.Text = days & " 天"
         Txt_NeedDays.Text = DateDiff(DateInterval.Day, Now, preDate)
-        If Int(Txt_NeedDays.Text < 0) Then
+        If Txt_NeedDays.Text < 0 Then
             MessageBox.Show("开始日期不能晚于预产期。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Me.Close()
         Else

@@ -45,7 +45,7 @@ Public Class fmUserRecord_Good
             ds.ReadXml(PubClass.CurrentDirectory & "\DataBase.Xml")  '读取XML文件内容
             ' The first "%" chunk holds the column names. Each later chunk is one row, with its
             ' values assigned to columns by position.
-            strRecords = ("" & ds.Tables(0).Rows(0).Item("infoToBeAdd").ToString).Split("%"c)
+            strRecords = ds.Tables(0).Rows(0).Item("infoToBeAdd").ToString.Split("%"c)
             myDataTable = New DataTable
             For i = 0 To strRecords.Length - 1
                 strTemp = strRecords(i).Split("/"c)

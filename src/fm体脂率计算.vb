@@ -3,7 +3,6 @@ Option Strict On
 
 Public Class fm体脂率计算
 
-    Private g体重 As Integer
     Private _身高 As Double
     Private _体重 As Double
     Private _颈围 As Double

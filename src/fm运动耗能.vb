@@ -81,7 +81,6 @@ Public Class fm运动耗能
                 Exit Sub
             End If
             txt_show.Text = ""
-            ThisEnergy = 0
             ' Energy is rate × weight × minutes; a rate of 0.05 at 60 and 30 minutes gives 90
             ' kcal.
             ThisEnergy = CDbl(ThisRate.Trim) * CDbl(txt_weight.Text.Trim) * CDbl(txt_time.Text.Trim)
@@ -138,7 +137,6 @@ Public Class fm运动耗能
             Exit Sub
         End If
         bt_xuanze.Enabled = True
-        ThisEnergy = 0
         ThisEnergy = CDbl(ThisRate.Trim) * CDbl(txt_weight.Text.Trim) * CDbl(txt_time.Text.Trim)
         ThisPowerSum += ThisEnergy
         txt_show.Text = txt_show.Text & "。"

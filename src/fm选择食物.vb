@@ -132,12 +132,12 @@ Public Class fm选择食物
             If PubClass.CheckInput("重量", Txt_weight.Text, 0.1D, 10000, False) Then
                 ' Columns 1 to 5 are read by position and converted to Double. Text that is not
                 ' numeric throws.
-                FoodsName = (FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(1).ToString
+                FoodsName = FoodsView.Item(DataGrid食物列表.CurrentRowIndex)(1).ToString
                 FoodsWeight = Txt_weight.Text
-                Energy = ((FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(2)).ToString
-                Protein = ((FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(3)).ToString
-                Fat = (FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(4).ToString
-                Tang = (FoodsView.Item(DataGrid食物列表.CurrentRowIndex))(5).ToString
+                Energy = FoodsView.Item(DataGrid食物列表.CurrentRowIndex)(2).ToString
+                Protein = FoodsView.Item(DataGrid食物列表.CurrentRowIndex)(3).ToString
+                Fat = FoodsView.Item(DataGrid食物列表.CurrentRowIndex)(4).ToString
+                Tang = FoodsView.Item(DataGrid食物列表.CurrentRowIndex)(5).ToString
                 Me.DialogResult = DialogResult.OK
             End If
         Else
