@@ -123,8 +123,8 @@ Public Class UCMyDate
         Dim JLabel As Label
 
 
-        ' FirstCell is the column of day 1, with Monday as column 0. A month starting on Wednesday puts
-        ' day 1 in Label2.
+        ' FirstCell is the column of day 1, with Monday as column 0. A month starting on Wednesday
+        ' puts day 1 in Label2.
         Select Case MyDate.DayOfWeek '檢查這個日期是星期幾 October 5, 2019
 
             Case DayOfWeek.Monday   '本月1日是星期一
@@ -177,8 +177,8 @@ Public Class UCMyDate
         Next I
 
 
-        ' This is the last cell index. For a 31-day month starting on Sunday, FirstCell is 6 and the last
-        ' cell is 36, so the 42 cells always suffice.
+        ' This is the last cell index. For a 31-day month starting on Sunday, FirstCell is 6 and the
+        ' last cell is 36, so the 42 cells always suffice.
         Dim LastCell As Integer = FirstCell + DaysInMonth - 1
 
         ' Runs after the hiding loops, so every day cell is shown again even if a loop above hid

@@ -247,8 +247,8 @@ Public Class fmUserRecord_Good
 #Region "按钮事件"
     Private Sub Btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Add.Click
         Btn_Save.Text = ""
-        ' ShowDate runs with today's date so that DaysFromStart holds today's offset when the record is
-        ' saved.
+        ' ShowDate runs with today's date so that DaysFromStart holds today's offset when the record
+        ' is saved.
         ShowDate = Now.Date
         Txt_Note.Text = Now.Year & "年" & Now.Month & "月" & Now.Day
         Newmode = True
